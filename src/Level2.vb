@@ -181,6 +181,7 @@ Public Class Level2
     ''' </summary>
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Ll1.Visible = True
+        Timer1.Start()
         ' Score is not reset on load, so the round continues from the carried total.
         Marks.Text = Score
         If ch = 0 Then

@@ -432,6 +432,7 @@ Public Class Level3
     ''' </summary>
     Private Sub Level3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Ll2.Visible = True
+        Timer1.Start()
         Marks.Text = Score
         ' An aid whose flag is already 1 stays hidden, so an aid used before this form loads is
         ' not offered again.

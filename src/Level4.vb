@@ -314,6 +314,7 @@ Public Class Level4
     ''' </summary>
     Private Sub Level4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Ll3.Visible = True
+        Timer1.Start()
         Marks.Text = Score
         If ch = 0 Then
             Vote.Visible = True

@@ -77,7 +77,7 @@ Public Class Level5
         If Qes22.Visible = True And ch1 = 0 And vot22.Visible = True Then
             ch1 = 1
             a22.Visible = False
-            c22.Visible = False
+            d22.Visible = False
             Fifty.Visible = False
         End If
         If Qes23.Visible = True And ch1 = 0 And vot23.Visible = True Then
@@ -114,7 +114,7 @@ Public Class Level5
         If Qes22.Visible = True And ch2 = 0 And vot22.Visible = True Then
             ch2 = 1
             a22.Visible = False
-            c22.Visible = False
+            d22.Visible = False
             Fifty1.Visible = False
         End If
         If Qes23.Visible = True And ch2 = 0 And vot23.Visible = True Then
@@ -386,6 +386,7 @@ Public Class Level5
     ''' </summary>
     Private Sub Level5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Ll4.Visible = True
+        Timer1.Start()
         Marks.Text = Score
         If ch = 0 Then
             Vote.Visible = True
