@@ -405,7 +405,7 @@ Partial Class Level1
         Me.ListBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.ItemHeight = 16
-        Me.ListBox1.Items.AddRange(New Object() {vbTab, "", vbTab & "Q 25", vbTab & "Q 24", vbTab & "Q 23", vbTab & "Q 22", vbTab & "Q 21", "", "             * LEVEL 04 *", "", vbTab & "Q 20", vbTab & "Q 19", vbTab & "Q 18", vbTab & "Q 17", vbTab & "Q 16", vbTab & "Q 15", "", "             * LEVEL 03 *", "", vbTab & "Q 14", vbTab & "Q 13", vbTab & "Q 12", vbTab & "Q 11", vbTab & "Q 10", vbTab & "Q 09", "", "             * LEVEL 02 *", "", vbTab & "Q 08", vbTab & "Q 07", vbTab & "Q 06", vbTab & "Q 04", "", "             * LEVEL 02 *", "", vbTab & "Q 03", vbTab & "Q 02", vbTab & "Q 01", "", "             * LEVEL 01 *", vbTab, vbTab, vbTab})
+        Me.ListBox1.Items.AddRange(New Object() {vbTab, "", vbTab & "Q 25", vbTab & "Q 24", vbTab & "Q 23", vbTab & "Q 22", vbTab & "Q 21", "", "             * LEVEL 05 *", "", vbTab & "Q 20", vbTab & "Q 19", vbTab & "Q 18", vbTab & "Q 17", vbTab & "Q 16", vbTab & "Q 15", "", "             * LEVEL 04 *", "", vbTab & "Q 14", vbTab & "Q 13", vbTab & "Q 12", vbTab & "Q 11", vbTab & "Q 10", vbTab & "Q 09", "", "             * LEVEL 03 *", "", vbTab & "Q 08", vbTab & "Q 07", vbTab & "Q 06", vbTab & "Q 05", vbTab & "Q 04", "", "             * LEVEL 02 *", "", vbTab & "Q 03", vbTab & "Q 02", vbTab & "Q 01", "", "             * LEVEL 01 *", vbTab, vbTab, vbTab})
         Me.ListBox1.Location = New System.Drawing.Point(-1, -2)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(214, 740)

@@ -174,6 +174,7 @@ Public Class Level1
             Lose.Show()
         End If
         Main.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub d3_Click(sender As Object, e As EventArgs) Handles d3.Click
@@ -188,6 +189,7 @@ Public Class Level1
             Lose.Show()
         End If
         Main.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub b3_Click(sender As Object, e As EventArgs) Handles b3.Click
@@ -201,6 +203,7 @@ Public Class Level1
             Lose.Show()
         End If
         Main.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub c3_Click(sender As Object, e As EventArgs) Handles c3.Click
@@ -214,6 +217,7 @@ Public Class Level1
             Lose.Show()
         End If
         Main.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub d2_Click(sender As Object, e As EventArgs) Handles d2.Click
@@ -237,6 +241,9 @@ Public Class Level1
         If time > 60 Then
             Timer1.Stop()
             MessageBox.Show("Time is Up")
+            Lose.Show()
+            Main.Hide()
+            Me.Hide()
         End If
     End Sub
 

@@ -361,7 +361,7 @@ Public Class Level2
         Else
             Lose.Show()
         End If
-        Level1.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub d8_Click(sender As Object, e As EventArgs) Handles d8.Click
@@ -376,7 +376,7 @@ Public Class Level2
         Else
             Lose.Show()
         End If
-        Level1.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub c8_Click(sender As Object, e As EventArgs) Handles c8.Click
@@ -390,7 +390,7 @@ Public Class Level2
         Else
             Lose.Show()
         End If
-        Level1.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub b8_Click(sender As Object, e As EventArgs) Handles b8.Click
@@ -404,7 +404,7 @@ Public Class Level2
         Else
             Lose.Show()
         End If
-        Level1.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub Qes6_Enter(sender As Object, e As EventArgs) Handles Qes6.Enter
@@ -421,11 +421,13 @@ Public Class Level2
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         time += 1
         lt1.Text = time
-        ' With a 1000 ms interval, the message comes on the tick that takes time past 60. Stopping
-        ' only halts the count; the question buttons still accept answers.
+        ' With a 1000 ms interval, the message comes on the tick that takes time past 60, and the
+        ' game ends in Lose.
         If time > 60 Then
             Timer1.Stop()
             MessageBox.Show("Time is Up")
+            Lose.Show()
+            Me.Hide()
         End If
     End Sub
 End Class

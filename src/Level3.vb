@@ -384,7 +384,7 @@ Public Class Level3
         Else
             Lose.Show()
         End If
-        Level2.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub c14_Click(sender As Object, e As EventArgs) Handles c14.Click
@@ -398,7 +398,7 @@ Public Class Level3
         Else
             Lose.Show()
         End If
-        Level2.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub b14_Click(sender As Object, e As EventArgs) Handles b14.Click
@@ -411,7 +411,7 @@ Public Class Level3
         Else
             Lose.Show()
         End If
-        Level2.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub d14_Click(sender As Object, e As EventArgs) Handles d14.Click
@@ -424,7 +424,7 @@ Public Class Level3
         Else
             Lose.Show()
         End If
-        Level2.Hide()
+        Me.Hide()
     End Sub
 
     ''' <summary>
@@ -452,7 +452,7 @@ Public Class Level3
 
     ''' <summary>
     ''' The interval is 1000 ms, so time counts roughly whole seconds. The test first passes on the
-    ''' tick that makes time 61. It only stops the timer and shows a message; no question changes.
+    ''' tick that makes time 61. It stops the timer, shows a message and ends the game in Lose.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         time = time + 1
@@ -460,6 +460,8 @@ Public Class Level3
         If time > 60 Then
             Timer1.Stop()
             MessageBox.Show("Time is Up")
+            Lose.Show()
+            Me.Hide()
         End If
     End Sub
 End Class

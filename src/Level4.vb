@@ -375,7 +375,7 @@ Public Class Level4
         Else
             Lose.Show()
         End If
-        Level3.Hide()
+        Me.Hide()
     End Sub
 
     Private Sub b20_Click(sender As Object, e As EventArgs) Handles b20.Click
@@ -388,7 +388,7 @@ Public Class Level4
         Else
             Lose.Show()
         End If
-        Level3.Hide()
+        Me.Hide()
 
     End Sub
 
@@ -402,7 +402,7 @@ Public Class Level4
         Else
             Lose.Show()
         End If
-        Level3.Hide()
+        Me.Hide()
 
     End Sub
 
@@ -417,7 +417,7 @@ Public Class Level4
         Else
             Lose.Show()
         End If
-        Level3.Hide()
+        Me.Hide()
 
     End Sub
 
@@ -427,11 +427,13 @@ Public Class Level4
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         time = time + 1
         lt1.Text = time
-        ' The limit is passed on the tick that makes time 61. Reaching it only stops the timer and
-        ' shows a message, and the current question stays open.
+        ' The limit is passed on the tick that makes time 61. Reaching it stops the timer, shows a
+        ' message and ends the game in Lose.
         If time > 60 Then
             Timer1.Stop()
             MessageBox.Show("Time is Up")
+            Lose.Show()
+            Me.Hide()
         End If
     End Sub
 

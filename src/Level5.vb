@@ -326,9 +326,10 @@ Public Class Level5
             youwin.Show()
         Else
             Lose.Show()
+            Me.Hide()
         End If
-        ' The previous level's form stays open behind this one until the round ends, and is hidden
-        ' here whichever screen opens.
+        ' Level4 already hid itself when it opened this form. A loss above hides this form too, so
+        ' its answers can't be clicked again behind Lose.
         Level4.Hide()
     End Sub
 
@@ -343,6 +344,7 @@ Public Class Level5
             youwin.Show()
         Else
             Lose.Show()
+            Me.Hide()
         End If
         Level4.Hide()
     End Sub
@@ -358,6 +360,7 @@ Public Class Level5
             youwin.Show()
         Else
             Lose.Show()
+            Me.Hide()
         End If
         Level4.Hide()
 
@@ -375,6 +378,7 @@ Public Class Level5
             youwin.Show()
         Else
             Lose.Show()
+            Me.Hide()
         End If
         Level4.Hide()
     End Sub
@@ -409,11 +413,12 @@ Public Class Level5
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         time = time + 1
         lt1.Text = CStr(time)
-        ' Stops on the tick that takes time to 61. It only shows a message: the answer buttons
-        ' stay usable.
+        ' Stops on the tick that takes time to 61, shows a message and ends the game in Lose.
         If time > 60 Then
             Timer1.Stop()
             MessageBox.Show("Time is Up")
+            Lose.Show()
+            Me.Hide()
         End If
     End Sub
 

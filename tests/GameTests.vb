@@ -34,21 +34,20 @@ Public Class GameTests
 
     ''' <summary>
     ''' Right answers all through a level, from a score that ends exactly on the pass mark or 5 short
-    ''' of it; the form before is hidden either way.
+    ''' of it; the level hides either way, so its last answers can't be clicked again, but for a
+    ''' won Level5, which youwin covers.
     ''' </summary>
     <Theory>
-    <InlineData("Level1", "c1 b2 d3", 10, "Main", "Level2")>
-    <InlineData("Level2", "b4 a5 a6 b7 d8", 30, "Level1", "Level3")>
-    <InlineData("Level3", "c9 b10 a11 d12 d13 c14", 55, "Level2", "Level4")>
-    <InlineData("Level4", "b15 c16 b17 d18 c19 d20", 80, "Level3", "Level5")>
-    <InlineData("Level5", "c21 c22 c23 d24 a25", 100, "Level4", "Level5.youwin")>
-    Sub LastAnswerPassesAtTheMarkAndLosesBelowIt(level As String, answers As String, mark As Integer, before As String, passed As String)
+    <InlineData("Level1", "c1 b2 d3", 10, "Level2")>
+    <InlineData("Level2", "b4 a5 a6 b7 d8", 30, "Level3")>
+    <InlineData("Level3", "c9 b10 a11 d12 d13 c14", 55, "Level4")>
+    <InlineData("Level4", "b15 c16 b17 d18 c19 d20", 80, "Level5")>
+    <InlineData("Level5", "c21 c22 c23 d24 a25", 100, "Level5.youwin")>
+    Sub LastAnswerPassesAtTheMarkAndLosesBelowIt(level As String, answers As String, mark As Integer, passed As String)
         Dim rightAnswers = answers.Split(" "c)
         For Each shortBy In {0, 5}
             Play(Sub(forms)
                      Score = mark - 5 * rightAnswers.Length - shortBy
-                     Dim previous = Part(forms, before)
-                     previous.Show()
                      Part(forms, level).Show()
                      For Each answer In rightAnswers
                          CType(Part(forms, level & "." & answer), Button).PerformClick()
@@ -56,7 +55,7 @@ Public Class GameTests
                      Assert.Equal(mark - shortBy, Score)
                      Assert.Equal(shortBy = 0, Part(forms, passed).Visible)
                      Assert.Equal(shortBy <> 0, forms.Lose.Visible)
-                     Assert.False(previous.Visible)
+                     Assert.Equal(level = "Level5" And shortBy = 0, Part(forms, level).Visible)
                  End Sub)
         Next
     End Sub
@@ -167,23 +166,44 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Sub Level2CountsOnFromTheCarriedTimeAndStopsPast60()
+    Sub Level1HandsOverToLevel2WhichCountsOnFromTheCarriedTime()
+        Play(Sub(forms)
+                 Score = 5
+                 forms.Main.Show()
+                 forms.Level1.Show()
+                 forms.Level1.a1.PerformClick()
+                 forms.Level1.a2.PerformClick()
+                 time = 40
+                 forms.Level1.d3.PerformClick()
+                 Assert.True(forms.Level2.Visible)
+                 Assert.False(forms.Main.Visible)
+                 Assert.False(forms.Level1.Visible)
+                 Wait(1300)
+                 Assert.Equal("41", forms.Level2.lt1.Text)
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' time is shared by the whole game; the tick that takes it past 60 ends the game in Lose, and
+    ''' in Level1 the start form goes too, so Start can't bring the round back.
+    ''' </summary>
+    <Theory>
+    <InlineData("Level1")>
+    <InlineData("Level2")>
+    <InlineData("Level3")>
+    <InlineData("Level4")>
+    <InlineData("Level5")>
+    Sub TimeUpEndsTheGameInLose(level As String)
         Dim said = Play(Sub(forms)
-                            Score = 5
+                            time = 60
                             forms.Main.Show()
-                            forms.Level1.Show()
-                            forms.Level1.a1.PerformClick()
-                            forms.Level1.a2.PerformClick()
-                            time = 59
-                            forms.Level1.d3.PerformClick()
-                            Dim level = forms.Level2
-                            Assert.True(level.Visible)
+                            Part(forms, level).Show()
                             Wait(1300)
-                            Assert.Equal("60", level.lt1.Text)
-                            Wait(2000)
-                            Assert.Equal("61", level.lt1.Text)
-                            Assert.False(level.Timer1.Enabled)
+                            Assert.Equal("61", Part(forms, level & ".lt1").Text)
+                            Assert.True(forms.Lose.Visible)
+                            Assert.False(Part(forms, level).Visible)
+                            Assert.Equal(level <> "Level1", forms.Main.Visible)
                         End Sub)
-        Assert.Equal("Time is Up", said.Last())
+        Assert.Equal({"Time is Up"}, said)
     End Sub
 End Class
