@@ -185,7 +185,8 @@ Public Class GameTests
 
     ''' <summary>
     ''' time is shared by the whole game; the tick that takes it past 60 ends the game in Lose, and
-    ''' in Level1 the start form goes too, so Start can't bring the round back.
+    ''' in Level1 the start form goes too, so Start can't bring the round back. The wait spans a
+    ''' second tick, which would say "Time is Up" again if the count had not stopped.
     ''' </summary>
     <Theory>
     <InlineData("Level1")>
@@ -198,7 +199,7 @@ Public Class GameTests
                             time = 60
                             forms.Main.Show()
                             Part(forms, level).Show()
-                            Wait(1300)
+                            Wait(2300)
                             Assert.Equal("61", Part(forms, level & ".lt1").Text)
                             Assert.True(forms.Lose.Visible)
                             Assert.False(Part(forms, level).Visible)
