@@ -82,7 +82,7 @@ Public Class Level1
         End If
     End Sub
 
-    Private Sub ph_Click(sender As Object, e As EventArgs) Handles Ph.Click
+    Private Sub Ph_Click(sender As Object, e As EventArgs) Handles Ph.Click
         If vot1.Visible = True And ch3 = 0 Then
             ch3 = 1
             MessageBox.Show("May be Sahara ")
@@ -234,7 +234,7 @@ Public Class Level1
         Timer1.Start()
     End Sub
 
-    Private Sub Tl1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 1000 ms, so time counts seconds, and the stop comes on the 61st tick.
         time = time + 1
         lt1.Text = time

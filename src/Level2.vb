@@ -128,7 +128,7 @@ Public Class Level2
     ''' <summary>
     ''' Each hint names one option, and the button is hidden after the single use guarded by ch3.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Ph.Click
+    Private Sub Ph_Click(sender As Object, e As EventArgs) Handles Ph.Click
         If vot4.Visible = True And ch3 = 0 Then
             ch3 = 1
             MessageBox.Show("May be Nazi ")
@@ -179,7 +179,7 @@ Public Class Level2
     ''' The help buttons start hidden in the designer and are shown only while their flag is still
     ''' 0. A help used in an earlier round therefore stays hidden here.
     ''' </summary>
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Level2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Ll1.Visible = True
         Timer1.Start()
         ' Score is not reset on load, so the round continues from the carried total.
