@@ -104,7 +104,7 @@ Public Class Level2
             d5.Visible = False
             Fifty1.Visible = False
         End If
-        If vot6.Visible = True And ch2 = 0 And vot6.Visible = True Then
+        If Qes6.Visible = True And ch2 = 0 And vot6.Visible = True Then
             ch2 = 1
             b6.Visible = False
             c6.Visible = False

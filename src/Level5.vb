@@ -412,7 +412,7 @@ Public Class Level5
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         time = time + 1
-        lt1.Text = CStr(time)
+        lt1.Text = time
         ' Stops on the tick that takes time to 61, shows a message and ends the game in Lose.
         If time > 60 Then
             Timer1.Stop()
